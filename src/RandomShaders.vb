@@ -1,5 +1,5 @@
 Public Class RandomShaders
-    ' Milliseconds, as the timers' intervals; SceneCaptures sets them.
+    ' The delay and interval in milliseconds, as the timers hold them, and a count; SceneCaptures sets them.
     Public CaptureInitialDelay As Integer = 2000
     Public CapturesMax As Integer = 10
     Public CaptureInterval As Integer = 100
