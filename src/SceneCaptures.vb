@@ -1,19 +1,25 @@
 Public Class SceneCaptures
     Private Sub btn_Use_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Use.Click
-        ' Any failed step skips the assignments after it, but the form still closes and the
-        ' earlier values stay set.
+        ' Every value is worked out before any is set: a failed step sets nothing and the form
+        ' stays open.
         Try
-            RandomShaders.CaptureInitialDelay = Val(tb_CID.Text) * 1000
+            Dim InitialDelay As Integer = Val(tb_CID.Text) * 1000
             ' CInt throws on non-numeric text, where Val would return 0.
-            RandomShaders.CapturesMax = Val(CInt(tb_CMAX.Text))
-            ' Rate to period: 4 captures per second gives 250 ms.
-            RandomShaders.CaptureInterval = 1 / Val(tb_CPS.Text) * 1000
+            Dim Captures As Integer = Val(CInt(tb_CMAX.Text))
+            ' Rate to period: 4 captures per second gives 250 ms; a rate of 0 throws.
+            Dim Interval As Integer = 1 / Val(tb_CPS.Text) * 1000
+            Dim ClipInterval As Integer = Val(tb_ClipChageInterval.Text) * 1000
+            ' A timer takes no interval under 1 ms.
+            If InitialDelay < 1 Or Interval < 1 Or ClipInterval < 1 Then Exit Sub
+            RandomShaders.CaptureInitialDelay = InitialDelay
+            RandomShaders.CapturesMax = Captures
+            RandomShaders.CaptureInterval = Interval
             RandomShaders.tmr_SceneCaptureStartWait.Interval = RandomShaders.CaptureInitialDelay
             RandomShaders.tmr_SceenCaptureDelay.Interval = RandomShaders.CaptureInterval
-            RandomShaders.tmr_ClipChange.Interval = Val(tb_ClipChageInterval.Text) * 1000
+            RandomShaders.tmr_ClipChange.Interval = ClipInterval
+            Me.Close()
         Catch Exception As Exception
         End Try
-        Me.Close()
     End Sub
 
     Private Sub SceneCaptures_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -32,8 +38,8 @@ Public Class SceneCaptures
 
             tb_CID.Text = (RandomShaders.tmr_SceneCaptureStartWait.Interval / 1000).ToString("#.####")
             tb_CMAX.Text = (RandomShaders.CapturesMax).ToString("#####")
-            ' Rounded to whole captures: a 300 ms interval shows 3, and Use then sets 333 ms.
-            tb_CPS.Text = (1 / RandomShaders.tmr_SceenCaptureDelay.Interval * 1000).ToString("#####")
+            ' Kept to four decimals: a 3000 ms interval shows .3333, and Use sets 3000 ms again.
+            tb_CPS.Text = (1 / RandomShaders.tmr_SceenCaptureDelay.Interval * 1000).ToString("#.####")
             tb_ms.Text = (RandomShaders.tmr_SceenCaptureDelay.Interval).ToString("########")
             tb_ClipChageInterval.Text = (RandomShaders.tmr_ClipChange.Interval / 1000).ToString("########")
             tb_ccms.Text = ((Val(tb_ClipChageInterval.Text) * 1000).ToString("########"))

@@ -39,6 +39,9 @@ Public Class SceneCapturesTests
 
         ' Its tooltips follow the main window's.
         Assert.False(OpenDialog(Sub(m) m.ToolTip1.Active = False).ToolTipSC.Active)
+
+        ' A rate under one capture a second keeps its decimals.
+        Assert.Equal(".3333", OpenDialog(Sub(m) m.tmr_SceenCaptureDelay.Interval = 3000).tb_CPS.Text)
     End Sub
 
     <Fact>
@@ -90,16 +93,18 @@ Public Class SceneCapturesTests
     End Sub
 
     <Fact>
-    Public Sub UseWithNonNumericCapturesAppliesDelayOnlyAndStillCloses()
-        Dim dialog = OpenDialog()
-        Dim main = RandomShaders.My.MyProject.Forms.RandomShaders
-        dialog.tb_CID.Text = "3"
-        dialog.tb_CMAX.Text = "many"
-        dialog.tb_CPS.Text = "4"
-        dialog.btn_Use.PerformClick()
-        Assert.Equal(3000, main.CaptureInitialDelay)
-        Assert.Equal({10, 100}, {main.CapturesMax, main.CaptureInterval})
-        Assert.Equal({2000, 100, 10000}, {main.tmr_SceneCaptureStartWait.Interval, main.tmr_SceenCaptureDelay.Interval, main.tmr_ClipChange.Interval})
-        Assert.True(dialog.IsDisposed)
+    Public Sub UseWithAnEmptyCountOrAZeroDelaySetsNothingAndStaysOpen()
+        ' The empty count throws; the zero delay is no timer interval.
+        For Each fields In {({"3", ""}), ({"0", "12"})}
+            Dim dialog = OpenDialog()
+            Dim main = RandomShaders.My.MyProject.Forms.RandomShaders
+            dialog.tb_CID.Text = fields(0)
+            dialog.tb_CMAX.Text = fields(1)
+            dialog.tb_CPS.Text = "4"
+            dialog.btn_Use.PerformClick()
+            Assert.Equal({2000, 10, 100}, {main.CaptureInitialDelay, main.CapturesMax, main.CaptureInterval})
+            Assert.Equal({2000, 100, 10000}, {main.tmr_SceneCaptureStartWait.Interval, main.tmr_SceenCaptureDelay.Interval, main.tmr_ClipChange.Interval})
+            Assert.False(dialog.IsDisposed)
+        Next
     End Sub
 End Class
