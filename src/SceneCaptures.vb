@@ -5,7 +5,7 @@ Public Class SceneCaptures
         Try
             Dim InitialDelay As Integer = Val(tb_CID.Text) * 1000
             ' CInt throws on non-numeric text, where Val would return 0.
-            Dim Captures As Integer = Val(CInt(tb_CMAX.Text))
+            Dim Captures As Integer = CInt(tb_CMAX.Text)
             ' Rate to period: 4 captures per second gives 250 ms; a rate of 0 throws.
             Dim Interval As Integer = 1 / Val(tb_CPS.Text) * 1000
             Dim ClipInterval As Integer = Val(tb_ClipChageInterval.Text) * 1000
