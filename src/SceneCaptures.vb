@@ -18,7 +18,7 @@ Public Class SceneCaptures
             RandomShaders.tmr_SceenCaptureDelay.Interval = RandomShaders.CaptureInterval
             RandomShaders.tmr_ClipChange.Interval = ClipInterval
             Me.Close()
-        Catch Exception As Exception
+        Catch ex As Exception
         End Try
     End Sub
 
